@@ -186,8 +186,7 @@ Partial Public Class Form1
     Dim Pro As Integer 'プログレスバー用
     Dim listn As Integer
     ''' <summary>
-    ''' Nothing until created with New or Stopwatch.StartNew. Calling Start, Stop or Elapsed before
-    ''' that throws NullReferenceException.
+    ''' Created with the form, so Start, Stop, Reset and Elapsed work from the first click.
     ''' </summary>
-    Dim sw1 As Stopwatch
+    Dim sw1 As New Stopwatch
 End Class
