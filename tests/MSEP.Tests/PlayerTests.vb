@@ -2,12 +2,6 @@ Imports System.IO
 
 ''' <summary>Jobs 5, 6, 7 and 12: the drop list, the slots and the player.</summary>
 Public Class PlayerTests
-    Private Shared ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "曲")
-
-    Private Shared Function Items(list As IEnumerable) As String()
-        Return list.Cast(Of Object).Select(Function(item) CStr(item)).ToArray()
-    End Function
-
     <Fact>
     Public Sub DroppedFilesGoIntoTheListAndEveryFileCombo()
         Dim list As String() = Nothing
@@ -15,10 +9,10 @@ Public Class PlayerTests
         Dim ui As New Ui(Ui.Press(DialogResult.Cancel))
         ui.Run(Sub()
                    Dim main = Ui.Start()
-                   Ui.Drop(main, Path.Combine(Folder, "入場.mp3"), Path.Combine(Folder, "b.wav"))
-                   list = Items(main.ListBox1.Items)
+                   Ui.Drop(main, Path.Combine(Ui.Folder, "入場.mp3"), Path.Combine(Ui.Folder, "b.wav"))
+                   list = main.ListBox1.Items.Cast(Of String).ToArray()
                    For n = 10 To 400 Step 10
-                       combos.Add(Items(DirectCast(main.Controls("ComboBox" & n), ComboBox).Items))
+                       combos.Add(DirectCast(main.Controls("ComboBox" & n), ComboBox).Items.Cast(Of String).ToArray())
                    Next
                End Sub)
         Assert.Equal({"入場.mp3", "b.wav"}, list)
@@ -32,7 +26,7 @@ Public Class PlayerTests
         Dim ui As New Ui(Ui.Press(DialogResult.Cancel))
         ui.Run(Sub()
                    Dim main = Ui.Start()
-                   Ui.Drop(main, Path.Combine(Folder, "a.mp3"), Path.Combine(Folder, "b.wav"))
+                   Ui.Drop(main, Path.Combine(Ui.Folder, "a.mp3"), Path.Combine(Ui.Folder, "b.wav"))
                    main.ComboBox70.SelectedIndex = 1
                    main.TrackBar70.Value = 80
                    main.ComboBox470.SelectedIndex = 12
@@ -42,7 +36,7 @@ Public Class PlayerTests
                    position = main.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
                    face = main.AxWindowsMediaPlayer1.Text
                End Sub)
-        Assert.Equal(Folder & "\b.wav", url)
+        Assert.Equal(Ui.Folder & "\b.wav", url)
         Assert.Equal(80, volume)
         Assert.Equal(12.0, position)
         Assert.StartsWith("再生中", face)
@@ -73,7 +67,7 @@ Public Class PlayerTests
         Dim ui As New Ui(Ui.Press(DialogResult.Cancel))
         ui.Run(Sub()
                    Dim main = Ui.Start()
-                   Ui.Drop(main, Path.Combine(Folder, "a.mp3"))
+                   Ui.Drop(main, Path.Combine(Ui.Folder, "a.mp3"))
                    main.Button13.PerformClick()
                    left.Add(main.ListBox1.Items.Count)
                    For n = 10 To 400 Step 10

@@ -3,7 +3,6 @@ Imports System.Text
 
 ''' <summary>Jobs 8 to 11: new project, save as, overwrite and open, and the .mpr line they share.</summary>
 Public Class ProjectTests
-    Private Shared ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "曲")
     Private Shared ReadOnly ShiftJis As Encoding = Encoding.GetEncoding("Shift-JIS")
 
     Private Shared Function NewFile() As String
@@ -13,7 +12,7 @@ Public Class ProjectTests
     ''' <summary>A project: two files dropped, a title, a file choice, a volume and a start position.</summary>
     Private Shared Function Fill() As Global.MSEP.Form1
         Dim main = Ui.Start()
-        Ui.Drop(main, Path.Combine(Folder, "入場.mp3"), Path.Combine(Folder, "b.wav"))
+        Ui.Drop(main, Path.Combine(Ui.Folder, "入場.mp3"), Path.Combine(Ui.Folder, "b.wav"))
         main.TextBox1.Text = "開会式"
         main.ComboBox20.SelectedIndex = 1
         main.TrackBar30.Value = 80
@@ -50,7 +49,7 @@ Public Class ProjectTests
         Assert.Equal({"試用中の制限について", "名前を付けて保存する", "保存が完了しました。"}, ui.Said)
         Dim line = Fields(file)
         Assert.Equal(143, line.Length)
-        Assert.Equal(Folder, line(0))
+        Assert.Equal(Ui.Folder, line(0))
         Assert.Equal({"開会式", ""}, line.Skip(1).Take(2))
         Assert.Equal({"-1", "1", "-1"}, line.Skip(21).Take(3))
         Assert.Equal({"50", "50", "80", "50"}, line.Skip(61).Take(4))
@@ -94,7 +93,7 @@ Public Class ProjectTests
                    main.Button2.PerformClick()
                End Sub)
         Assert.Equal({"試用中の制限について", "名前を付けて保存する", "保存が完了しました。", "開くファイルを選択してください"}, ui.Said)
-        Assert.Equal("開会式|表彰 閉会|b.wav|80|12|入場.mp3 b.wav|" & Folder & "\b.wav", state)
+        Assert.Equal("開会式|表彰 閉会|b.wav|80|12|入場.mp3 b.wav|" & Ui.Folder & "\b.wav", state)
         Assert.Equal("0", Fields(file)(21))
     End Sub
 End Class

@@ -99,6 +99,9 @@ Friend Class Ui
         Return main
     End Function
 
+    ''' <summary>The folder the dropped files are named in; none of them need exist.</summary>
+    Public Shared ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "曲")
+
     ''' <summary>Drops files on the main window's list, as a file manager does.</summary>
     Public Shared Sub Drop(main As Global.MSEP.Form1, ParamArray paths As String())
         Dim data As New DataObject(DataFormats.FileDrop, paths)
