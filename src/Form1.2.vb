@@ -63,9 +63,10 @@ Partial Public Class Form1
 
     Private Sub ListBox1_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles ListBox1.DragDrop
         Dim fileList() As String 'We declare an Array of 'files'. This is where the files will be stored. 
-        ' This holds at most 101 names (indexes 0 to 100). A drop of more files overflows it.
+        ' This is resized below to hold every name in the drop.
         Dim fileList2(100) As String 'We declare an Array of 'files'. This is where the files will be stored. 
         fileList = e.Data.GetData(DataFormats.FileDrop, False) 'We create a true copy of the array. 
+        ReDim fileList2(UBound(fileList))
         ' Only the first file's folder is kept. Files from other folders in the same drop share
         ' it.
         DirectoryName = System.IO.Path.GetDirectoryName(fileList(0))

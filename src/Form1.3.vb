@@ -167,6 +167,8 @@ e0:
 
         sr.Close()
 e0:
+        ' An error jumps past the Close above, so the file is closed here too.
+        If sr IsNot Nothing Then sr.Close()
 
     End Sub
 
@@ -338,7 +340,8 @@ e0:
         ListBox1.Items.Clear()
         combodelate()
         ' A new project sets every slider to 50, clears all start positions and empties the text
-        ' fields.
+        ' fields. It has no file yet, so overwrite saving asks for a name.
+        openedname = Nothing
         For n As Integer = 0 To 39
             CType(Controls("TrackBar" & ((n + 1) * 10)), TrackBar).Value = 50
         Next

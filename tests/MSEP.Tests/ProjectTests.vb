@@ -61,15 +61,18 @@ Public Class ProjectTests
     Public Sub OverwriteGoesToTheFileSavedAsAndWithNoneFallsBackToSaveAs()
         Dim file = NewFile()
         Dim first As String() = Nothing
-        Dim ui As New Ui(Ui.Press(DialogResult.Cancel), Ui.TypePath(file), Ui.Press(DialogResult.OK))
+        Dim ui As New Ui(Ui.Press(DialogResult.Cancel), Ui.TypePath(file), Ui.Press(DialogResult.OK), Ui.Press(DialogResult.Cancel))
         ui.Run(Sub()
                    Dim main = Fill()
                    main.上書き保存するToolStripMenuItem.PerformClick()
                    first = Fields(file)
                    main.TextBox1.Text = "閉会式"
                    main.Button2.PerformClick()
+                   ' After New, the saved file is no longer the project's: overwrite asks for a name.
+                   main.Button1.PerformClick()
+                   main.Button2.PerformClick()
                End Sub)
-        Assert.Equal({"試用中の制限について", "名前を付けて保存する", "保存が完了しました。"}, ui.Said)
+        Assert.Equal({"試用中の制限について", "名前を付けて保存する", "保存が完了しました。", "名前を付けて保存する"}, ui.Said)
         Assert.Equal("開会式", first(1))
         Assert.Equal("閉会式", Fields(file)(1))
     End Sub
