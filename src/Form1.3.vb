@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' in the name picks the matching controls: Button30 uses ComboBox30 for the file, TrackBar30
     ''' for the volume and ComboBox430 for the start position.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button10.Click, Button20.Click, Button30.Click, Button40.Click, Button50.Click, Button60.Click, Button70.Click, Button80.Click, Button160.Click, Button140.Click, Button120.Click, Button100.Click, Button150.Click, Button130.Click, Button110.Click, Button90.Click, Button240.Click, Button220.Click, Button200.Click, Button180.Click, Button230.Click, Button210.Click, Button190.Click, Button170.Click, Button400.Click, Button380.Click, Button360.Click, Button340.Click, Button390.Click, Button370.Click, Button350.Click, Button330.Click, Button320.Click, Button300.Click, Button280.Click, Button260.Click, Button310.Click, Button290.Click, Button270.Click, Button250.Click
+    Private Sub PlayButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button10.Click, Button20.Click, Button30.Click, Button40.Click, Button50.Click, Button60.Click, Button70.Click, Button80.Click, Button160.Click, Button140.Click, Button120.Click, Button100.Click, Button150.Click, Button130.Click, Button110.Click, Button90.Click, Button240.Click, Button220.Click, Button200.Click, Button180.Click, Button230.Click, Button210.Click, Button190.Click, Button170.Click, Button400.Click, Button380.Click, Button360.Click, Button340.Click, Button390.Click, Button370.Click, Button350.Click, Button330.Click, Button320.Click, Button300.Click, Button280.Click, Button260.Click, Button310.Click, Button290.Click, Button270.Click, Button250.Click
 
         ' Once License reaches 10 while Pro is 0, any play button ends the whole process instead
         ' of playing.
@@ -36,7 +36,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         新規作成ToolStripMenuItem_Click(sender, e)
     End Sub
 
