@@ -100,9 +100,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        Dim act As Boolean = True
         Select Case CheckBox1.Checked
-            Case act
+            Case True
                 AxWindowsMediaPlayer1.settings.setMode("loop", True)
             Case Else
                 AxWindowsMediaPlayer1.settings.setMode("loop", False)

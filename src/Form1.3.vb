@@ -154,7 +154,7 @@ e0:
 
             For n = 101 To 140
                 Dim parsed As Integer = Integer.Parse(strs(n))
-                CType(Controls("ComboBox" & ((n - 60) * 10)), ComboBox).SelectedIndex = strs(n)
+                CType(Controls("ComboBox" & ((n - 60) * 10)), ComboBox).SelectedIndex = parsed
             Next
 
             For i = 141 To UBound(strs)
