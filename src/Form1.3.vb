@@ -80,9 +80,8 @@ e0:
 
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
         Dim result As Integer = MsgBox("プログラムを終了しますか？", MsgBoxStyle.YesNo, "確認")
-        ' MsgBox returns MsgBoxResult, whose No has the same value as DialogResult.No, so choosing
-        ' No cancels closing.
-        If result = DialogResult.No Then
+        ' Choosing No cancels closing.
+        If result = MsgBoxResult.No Then
             e.Cancel = True
         End If
     End Sub
