@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 and 3, and the codes that 停止 reads (job 7): the licence rules.</summary>
+''' <summary>The licence rules: the licence dialog, the licence info, and the codes that 停止 reads.</summary>
 Public Class LicenceTests
     Private Shared ReadOnly Property Saved As Global.MSEP.My.MySettings
         Get

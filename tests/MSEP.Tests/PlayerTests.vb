@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Jobs 5, 6, 7 and 12: the drop list, the slots and the player.</summary>
+''' <summary>The drop list, the slots and the player.</summary>
 Public Class PlayerTests
     <Fact>
     Public Sub DroppedFilesGoIntoTheListAndEveryFileCombo()

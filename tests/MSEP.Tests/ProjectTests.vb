@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Text
 
-''' <summary>Jobs 8 to 11: new project, save as, overwrite and open, and the .mpr line they share.</summary>
+''' <summary>New project, save as, overwrite and open, and the .mpr line they share.</summary>
 Public Class ProjectTests
     Private Shared ReadOnly ShiftJis As Encoding = Encoding.GetEncoding("Shift-JIS")
 

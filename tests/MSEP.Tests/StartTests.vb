@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Jobs 1, 4, 15, 16 and 17: the start, the trial limits and the window's menus.</summary>
+''' <summary>The start, the trial limits and the window's menus.</summary>
 Public Class StartTests
     <Fact>
     Public Sub LaunchShowsTheTrialDialogFirstAndKeepsTheUseCount()

@@ -1,4 +1,4 @@
-''' <summary>Jobs 13 and 14: the stopwatch and the countdown.</summary>
+''' <summary>The stopwatch and the countdown.</summary>
 Public Class TimerTests
     <Fact>
     Public Sub StopwatchCountsPausesResumesAndResets()
